@@ -20,8 +20,13 @@ Public Class FrmAddGradeTests
         Return CType(Form.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>Runs one of the form's protected event paths, as Windows Forms does.</summary>
+    Sub CallProtected(method As String, argument As Object)
+        GetType(Form).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, {argument})
+    End Sub
+
     Sub Press(key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, {New KeyEventArgs(key)})
+        CallProtected("OnKeyDown", New KeyEventArgs(key))
     End Sub
 
     Sub Add(radio As String)
@@ -71,7 +76,7 @@ Public Class FrmAddGradeTests
         Press(Keys.A)
         Assert.True(Find(Of RadioButton)("RdbE").Checked)
 
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        CallProtected("OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Assert.True(Find(Of Button)("BtnAddGrade").Focused)
         Press(Keys.A)
         Assert.True(Find(Of RadioButton)("RdbA").Checked)
@@ -79,8 +84,9 @@ Public Class FrmAddGradeTests
 
     <Fact>
     Public Sub AddingGradesListsThemAndMovesTheMarkerToTheAverage()
+        Find(Of RadioButton)("RdbB").Focus()
         Press(Keys.A)
-        GetType(Form).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, {Keys.Enter})
+        CallProtected("ProcessDialogKey", Keys.Enter)
         Assert.Equal({"A"}, Grades())
         Assert.Equal("1", Find(Of TextBox)("TxtIncrement").Text)
         Assert.Equal(0, Marker)
