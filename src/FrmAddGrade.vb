@@ -292,11 +292,12 @@ Public Class FrmAddGrade
 
                 ' Save screenshot to file
                 Try
-                    bmp.Save(save.FileName)
+                    bmp.Save(save.FileName, If(save.FilterIndex = 2, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Png))
                     MessageBox.Show("Screenshot saved successfully!", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch ex As Exception
                     MessageBox.Show("An error occurred while saving the screenshot: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
+                bmp.Dispose()
             End If
         End Using
     End Sub
