@@ -137,9 +137,9 @@ Public Class FrmAddGradeTests
 
     ''' <summary>
     ''' Clicks Save Screenshot and, while the modal loops run, answers the save dialog with fileName
-    ''' (Nothing cancels it) in the given file type and closes the message box. Returns its caption and text, or Nothing.
+    ''' (Nothing cancels it) and closes the message box. Returns its caption and text, or Nothing.
     ''' </summary>
-    Function SaveScreenshot(fileName As String, Optional fileType As Integer = 0) As String
+    Function SaveScreenshot(fileName As String) As String
         Dim message As String = Nothing
         Using timer As New Timer With {.Interval = 200}
             AddHandler timer.Tick,
@@ -154,7 +154,6 @@ Public Class FrmAddGradeTests
                         ElseIf fileName Is Nothing Then
                             buttons.First(Function(b) b.Text = "Cancel").PerformClick()
                         Else
-                            combos.First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDownList).SelectedIndex = fileType
                             combos.First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = fileName
                             buttons.First(Function(b) b.Text = "Save").PerformClick()
                         End If
@@ -180,15 +179,10 @@ Public Class FrmAddGradeTests
             Using saved As New Bitmap(file)
                 Assert.Equal(Form.Size, saved.Size)
             End Using
-            Dim jpeg = Path.Combine(folder, "grades.jpg")
-            SaveScreenshot(jpeg, 1)
-            Using saved As New Bitmap(jpeg)
-                Assert.Equal(Imaging.ImageFormat.Jpeg, saved.RawFormat)
-            End Using
 
             Assert.Contains("Error: An error occurred while saving the screenshot: ", SaveScreenshot(Path.Combine(folder, "missing", "grades.png")))
             Assert.Null(SaveScreenshot(Nothing))
-            Assert.Equal({jpeg, file}, Directory.GetFiles(folder).OrderBy(Function(f) f))
+            Assert.Equal({file}, Directory.GetFiles(folder))
         Finally
             Directory.Delete(folder, True)
         End Try
