@@ -247,7 +247,7 @@ Public Class FrmAddGrade
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TxtTitle.TextChanged
+    Private Sub TxtTitle_TextChanged(sender As Object, e As EventArgs) Handles TxtTitle.TextChanged
 
         If TxtTitle.Text <> "" Then
             LblPlaceholder.Visible = False
