@@ -134,16 +134,16 @@ Public Class FrmAddGrade
         amt = AryGradeAlp.Count
         total = 0
 
-        Dim objectifier As Object
+        Dim objgrade As Object
 
 
         Dim lstNum As New List(Of Integer)
 
 
-        For Each objectifier In AryGradeAlp
+        For Each objgrade In AryGradeAlp
             ' Convert hands back its result through the AlptoNum field, so it must be read right
             ' after the call.
-            Convert(objectifier)
+            Convert(objgrade)
             lstNum.Add(AlptoNum)
         Next
 
